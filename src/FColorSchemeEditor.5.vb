@@ -1,0 +1,340 @@
+Partial Public Class FColorSchemeEditor
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+    Private Sub ColorSchemeEditor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The window title shows the assembly's file version as major.minor.build.
+        Me.Text = "Inventor Color Scheme Editor - Version " & FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location).FileMajorPart & "." & _
+                    FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location).FileMinorPart & "." & _
+                    FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location).FileBuildPart
+        Dim x As New FAbout
+        x.TimerEnabled = False
+        ' ShowDialog blocks, so the version list is filled only after this dialog is closed.
+        x.ShowDialog()
+
+        'Get Key of Inventor Stuff
+        Dim InventorKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Autodesk\Inventor")
+
+        'Get Subkeys underneath inventor
+        Dim SubKeys As String() = InventorKey.GetSubKeyNames
+        ' Only subkeys named RegistryVersion... are offered as versions, and other subkeys under
+        ' the Inventor key are skipped.
+        For i As Integer = 1 To SubKeys.GetUpperBound(0)
+            If SubKeys(i).StartsWith("RegistryVersion") Then
+                ' "RegistryVersion" is 15 characters, so Substring(15) is the text after the
+                ' prefix. Val reads its leading number, for example "RegistryVersion10.0" gives
+                ' 10.0. A suffix that does not start with a number gives 0 and is filtered out
+                ' below.
+                Dim Version As Double = Val(SubKeys(i).Substring(15))
+                'Include only version 9 or above
+                If Version >= 9.0 Then
+                    ' The full subkey name is stored, not the number, because ReadColorSchemes and
+                    ' WriteColorSchemes use it as a path segment under the Inventor key.
+                    cbProductList.Items.Add(SubKeys(i))
+                End If
+            End If
+        Next
+
+        ' Setting the index raises SelectedIndexChanged, which loads the schemes of the first
+        ' listed version.
+        cbProductList.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds the ColorScheme table from the registry schemes of the given version subkey.
+    ''' </summary>
+    Private Sub ReadColorSchemes(ByVal PRoduct As String)
+        Dim m_colorscheme As XMLSchemaColor.ColorSchemeDataTable = dsSchemeColor.ColorScheme
+        Dim m_Row As XMLSchemaColor.ColorSchemeRow
+        ' Clears the rows of the previous version, so switching versions never mixes schemes from
+        ' two versions.
+        m_colorscheme.Rows.Clear()
+
+        Dim RegistryCurrentUser As Microsoft.Win32.RegistryKey
+        Dim registrycurrentuserkey As String = "Software\Autodesk\Inventor\" & PRoduct & "\System\Preferences\ColorSchemes\Schemes"
+
+        RegistryCurrentUser = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(registrycurrentuserkey)
+        ' A version without a Schemes key leaves the table empty.
+        If Not RegistryCurrentUser Is Nothing Then
+            Dim schemes As String() = RegistryCurrentUser.GetSubKeyNames
+            ' Each subkey under Schemes becomes one row, and the subkey name is kept as the scheme
+            ' name used when writing back.
+            For i As Integer = 0 To schemes.GetUpperBound(0)
+
+                m_Row = m_colorscheme.NewRow
+                m_Row.colSchemeName = schemes(i)
+                m_Row.col2DBottomScreenColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("2DBottomScreenColor"))
+                m_Row.col2DHighlightColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("2DHighlightColor"))
+                m_Row.col2DPrimarySelectColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("2DPrimarySelectColor"))
+                m_Row.col2DScreenColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("2DScreenColor"))
+                m_Row.col2DSheetBorderColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("2DSheetBorderColor"))
+                m_Row.col2DSheetColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("2DSheetColor"))
+                m_Row.col2DTopScreenColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("2DTopScreenColor"))
+                ' The line weights and the texture path below are copied as stored, without colour
+                ' conversion, and are written back the same way.
+                m_Row.col3DThickLine = RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("3DThickLine")
+                m_Row.col3DThinLine = RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("3DThinLine")
+                m_Row.colAddPreviewColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("AddPreviewColor"))
+                m_Row.colBackgroundComponentColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("BackgroundComponentColor"))
+                m_Row.colBBoxEdgeColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("BBoxEdgeColor"))
+                m_Row.colBBoxShadedColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("BBoxShadedColor"))
+                m_Row.colBottomScreenColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("BottomScreenColor"))
+                m_Row.colConstrainConstructionColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ConstrainConstructionColor"))
+                m_Row.colConstrainConstructionColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ConstrainConstructionColor"))
+                m_Row.colConstrainCurveColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ConstrainCurveColor"))
+                m_Row.colConstrainCurveColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ConstrainCurveColor"))
+                m_Row.colCutPreviewColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("CutPreviewColor"))
+                m_Row.colDimensionColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("DimensionColor"))
+                m_Row.colDOFFixedColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("DOFFixedColor"))
+                m_Row.colDOFFreeColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("DOFFreeColor"))
+                m_Row.colDrivenDimensionColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("DrivenDimensionColor"))
+                m_Row.colEnabledInactiveComponentColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("EnabledInactiveComponentColor"))
+                m_Row.colEnvironmentTexturePath = RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("EnvironmentTexturePath")
+                m_Row.colFullConstrainConstructionColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("FullConstrainConstructionColor"))
+                m_Row.colFullConstrainCurveColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("FullConstrainCurveColor"))
+                m_Row.colGridColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("GridColor"))
+                m_Row.colHighlightColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("HighlightColor"))
+                m_Row.colIntersectPreviewColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("IntersectPreviewColor"))
+                m_Row.colMeasureColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("MeasureColor"))
+                m_Row.colOverConstrainConstructionColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("OverConstrainConstructionColor"))
+                m_Row.colOverConstrainCurveColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("OverConstrainCurveColor"))
+                m_Row.colPrimarySelectColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("PrimarySelectColor"))
+                m_Row.colReferenceCurveColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ReferenceCurveColor"))
+                m_Row.colReticleColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ReticleColor"))
+                m_Row.colScreenColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ScreenColor"))
+                m_Row.colSecondarySelectColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("SecondarySelectColor"))
+                m_Row.colSickColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("SickColor"))
+                m_Row.colSketchPreviewColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("SketchPreviewColor"))
+                m_Row.colTopScreenColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("TopScreenColor"))
+                m_Row.colTriadOriginColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("TriadOriginColor"))
+                m_Row.colTriadUnselectableColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("TriadUnselectableColor"))
+                m_Row.colTriadXColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("TriadXColor"))
+                m_Row.colTriadYColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("TriadYColor"))
+                m_Row.colTriadZColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("TriadZColor"))
+                m_Row.colUnderConstrainConstructionColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("UnderConstrainConstructionColor"))
+                m_Row.colUnderConstrainCurveColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("UnderConstrainCurveColor"))
+                m_Row.colWorkFeatureColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("WorkFeatureColor"))
+                m_Row.colInclusiveSelectionColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("InclusiveSelectionColor"))
+                m_Row.colExclusiveSelectionColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ExclusiveSelectionColor"))
+                m_Row.colWorkPlaneColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("WorkPlaneColor"))
+                m_Row.colWorkPlaneBackColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("WorkPlaneBackColor"))
+                m_Row.colSupplementalSelectColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("SupplementalSelectColor"))
+                m_Row.colAuxiliarySelectColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("AuxiliarySelectColor"))
+                'Sheet Metal specific settings color
+                m_Row.colBendGlyphColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("BendGlyphColor"))
+                m_Row.colBendGlyphBorderColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("BendGlyphBorderColor"))
+                m_Row.colBendOrderGlyphColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("BendOrderGlyphColor"))
+                m_Row.colBendOrderGlyphBorderColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("BendOrderGlyphBorderColor"))
+                m_Row.colCornerGlyphColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("CornerGlyphColor"))
+                m_Row.colCornerGlyphBorderColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("CornerGlyphBorderColor"))
+                m_Row.colGlyphEditColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("GlyphEditColor"))
+                m_Row.colGlyphEditBorderColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("GlyphEditBorderColor"))
+                m_Row.colGlyphBorderColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("GlyphBorderColor"))
+                m_Row.colTransientSurfaceColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("TransientSurfaceColor"))
+                m_Row.colFlatPatternWireColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("FlatPatternWireColor"))
+                m_Row.colPunchWireColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("PunchWireColor"))
+                m_Row.colRollWireColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("RollWireColor"))
+                'Version 10 additions
+                m_Row.colTertiarySelectColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("TertiarySelectColor"))
+                m_Row.colConstructionFaceColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ConstructionFaceColor"))
+                m_Row.colConstructionEdgeColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("ConstructionEdgeColor"))
+                m_Row.colInteroperabilityMatchedColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("InteroperabilityMatchedColor"))
+                m_Row.colInteroperabilityUpdatedColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("InteroperabilityUpdatedColor"))
+                m_Row.colInteroperabilityDeletedColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("InteroperabilityDeletedColor"))
+                m_Row.colInteroperabilityOrphanedColor = Me.ColorFromString(RegistryCurrentUser.OpenSubKey(schemes(i)).GetValue("InteroperabilityOrphanedColor"))
+                'added in version 10
+                m_Row.EndEdit()
+                m_colorscheme.Rows.Add(m_Row)
+            Next
+            RegistryCurrentUser.Close()
+        End If
+        ' Marks every loaded row unchanged, so later edits in the grid show up as modifications
+        ' against the registry state. This also runs when no Schemes key exists, leaving an empty
+        ' table.
+        m_colorscheme.AcceptChanges()
+    End Sub
+
+    ''' <summary>
+    ''' Writes every row of the table to its own subkey under the selected version's Schemes key. It
+    ''' only creates or overwrites values. Scheme keys with no matching row are left in the registry
+    ''' as they are.
+    ''' </summary>
+    Private Sub WriteColorSchemes(ByVal Product As String)
+        Dim m_colorscheme As XMLSchemaColor.ColorSchemeDataTable = dsSchemeColor.ColorScheme
+        Dim RegistryNewKey As Microsoft.Win32.RegistryKey
+        ' The trailing backslash lets the scheme name be appended directly as the last path
+        ' segment.
+        Dim RegistryKeyString As String = "Software\Autodesk\Inventor\" & Product & "\System\Preferences\ColorSchemes\Schemes\"
+        Dim drow As XMLSchemaColor.ColorSchemeRow
+        For Each drow In dsSchemeColor.ColorScheme
+            ' CreateSubKey opens the scheme key for writing, and creates it first if it is not
+            ' there.
+            RegistryNewKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegistryKeyString & drow.colSchemeName)
+            ' Colours are written back as "r,g,b,a" text, the form ColorFromString reads.
+            RegistryNewKey.SetValue("2DBottomScreenColor", Me.StringFromColor(drow.col2DBottomScreenColor))
+            RegistryNewKey.SetValue("2DHighlightColor", Me.StringFromColor(drow.col2DHighlightColor))
+            RegistryNewKey.SetValue("2DPrimarySelectColor", Me.StringFromColor(drow.col2DPrimarySelectColor))
+            RegistryNewKey.SetValue("2DScreenColor", Me.StringFromColor(drow.col2DScreenColor))
+            RegistryNewKey.SetValue("2DSheetBorderColor", Me.StringFromColor(drow.col2DSheetBorderColor))
+            RegistryNewKey.SetValue("2DSheetColor", Me.StringFromColor(drow.col2DSheetColor))
+            RegistryNewKey.SetValue("2DTopScreenColor", Me.StringFromColor(drow.col2DTopScreenColor))
+            RegistryNewKey.SetValue("3DThickLine", drow.col3DThickLine)
+            RegistryNewKey.SetValue("3DThinLine", drow.col3DThinLine)
+            RegistryNewKey.SetValue("AddPreviewColor", Me.StringFromColor(drow.colAddPreviewColor))
+            RegistryNewKey.SetValue("BackgroundComponentColor", Me.StringFromColor(drow.colBackgroundComponentColor))
+            RegistryNewKey.SetValue("BBoxEdgeColor", Me.StringFromColor(drow.colBBoxEdgeColor))
+            RegistryNewKey.SetValue("BBoxShadedColor", Me.StringFromColor(drow.colBBoxShadedColor))
+            RegistryNewKey.SetValue("BottomScreenColor", Me.StringFromColor(drow.colBottomScreenColor))
+            RegistryNewKey.SetValue("ConstrainConstructionColor", Me.StringFromColor(drow.colConstrainConstructionColor))
+            RegistryNewKey.SetValue("ConstrainCurveColor", Me.StringFromColor(drow.colConstrainCurveColor))
+            RegistryNewKey.SetValue("CutPreviewColor", Me.StringFromColor(drow.colCutPreviewColor))
+            RegistryNewKey.SetValue("DimensionColor", Me.StringFromColor(drow.colDimensionColor))
+            RegistryNewKey.SetValue("DOFFixedColor", Me.StringFromColor(drow.colDOFFixedColor))
+            RegistryNewKey.SetValue("DOFFreeColor", Me.StringFromColor(drow.colDOFFreeColor))
+            RegistryNewKey.SetValue("DrivenDimensionColor", Me.StringFromColor(drow.colDrivenDimensionColor))
+            RegistryNewKey.SetValue("EnabledInactiveComponentColor", Me.StringFromColor(drow.colEnabledInactiveComponentColor))
+            RegistryNewKey.SetValue("EnvironmentTexturePath", drow.colEnvironmentTexturePath)
+            RegistryNewKey.SetValue("FullConstrainConstructionColor", Me.StringFromColor(drow.colFullConstrainConstructionColor))
+            RegistryNewKey.SetValue("FullConstrainCurveColor", Me.StringFromColor(drow.colFullConstrainCurveColor))
+            RegistryNewKey.SetValue("GridColor", Me.StringFromColor(drow.colGridColor))
+            RegistryNewKey.SetValue("HighlightColor", Me.StringFromColor(drow.colHighlightColor))
+            RegistryNewKey.SetValue("IntersectPreviewColor", Me.StringFromColor(drow.colIntersectPreviewColor))
+            RegistryNewKey.SetValue("MeasureColor", Me.StringFromColor(drow.colMeasureColor))
+            RegistryNewKey.SetValue("OverConstrainConstructionColor", Me.StringFromColor(drow.colOverConstrainConstructionColor))
+            RegistryNewKey.SetValue("OverConstrainCurveColor", Me.StringFromColor(drow.colOverConstrainCurveColor))
+            RegistryNewKey.SetValue("PrimarySelectColor", Me.StringFromColor(drow.colPrimarySelectColor))
+            RegistryNewKey.SetValue("ReferenceCurveColor", Me.StringFromColor(drow.colReferenceCurveColor))
+            RegistryNewKey.SetValue("ReticleColor", Me.StringFromColor(drow.colReticleColor))
+            RegistryNewKey.SetValue("ScreenColor", Me.StringFromColor(drow.colScreenColor))
+            RegistryNewKey.SetValue("SecondarySelectColor", Me.StringFromColor(drow.colSecondarySelectColor))
+            RegistryNewKey.SetValue("SickColor", Me.StringFromColor(drow.colSickColor))
+            RegistryNewKey.SetValue("SketchPreviewColor", Me.StringFromColor(drow.colSketchPreviewColor))
+            RegistryNewKey.SetValue("TopScreenColor", Me.StringFromColor(drow.colTopScreenColor))
+            RegistryNewKey.SetValue("TriadOriginColor", Me.StringFromColor(drow.colTriadOriginColor))
+            RegistryNewKey.SetValue("TriadUnselectableColor", Me.StringFromColor(drow.colTriadUnselectableColor))
+            RegistryNewKey.SetValue("TriadXColor", Me.StringFromColor(drow.colTriadXColor))
+            RegistryNewKey.SetValue("TriadYColor", Me.StringFromColor(drow.colTriadYColor))
+            RegistryNewKey.SetValue("TriadZColor", Me.StringFromColor(drow.colTriadZColor))
+            RegistryNewKey.SetValue("UnderConstrainConstructionColor", Me.StringFromColor(drow.colUnderConstrainConstructionColor))
+            RegistryNewKey.SetValue("UnderConstrainCurveColor", Me.StringFromColor(drow.colUnderConstrainCurveColor))
+            RegistryNewKey.SetValue("WorkFeatureColor", Me.StringFromColor(drow.colWorkFeatureColor))
+            RegistryNewKey.SetValue("InclusiveSelectionColor", Me.StringFromColor(drow.colInclusiveSelectionColor))
+            RegistryNewKey.SetValue("ExclusiveSelectionColor", Me.StringFromColor(drow.colExclusiveSelectionColor))
+            RegistryNewKey.SetValue("WorkPlaneColor", Me.StringFromColor(drow.colWorkPlaneColor))
+            RegistryNewKey.SetValue("WorkPlaneBackColor", Me.StringFromColor(drow.colWorkPlaneBackColor))
+            RegistryNewKey.SetValue("SupplementalSelectColor", Me.StringFromColor(drow.colSupplementalSelectColor))
+            RegistryNewKey.SetValue("AuxiliarySelectColor", Me.StringFromColor(drow.colAuxiliarySelectColor))
+            'Sheet Metal specific settings color
+            RegistryNewKey.SetValue("BendGlyphColor", Me.StringFromColor(drow.colBendGlyphColor))
+            RegistryNewKey.SetValue("BendGlyphBorderColor", Me.StringFromColor(drow.colBendGlyphBorderColor))
+            RegistryNewKey.SetValue("BendOrderGlyphColor", Me.StringFromColor(drow.colBendOrderGlyphColor))
+            RegistryNewKey.SetValue("BendOrderGlyphBorderColor", Me.StringFromColor(drow.colBendOrderGlyphBorderColor))
+            RegistryNewKey.SetValue("CornerGlyphColor", Me.StringFromColor(drow.colCornerGlyphColor))
+            RegistryNewKey.SetValue("CornerGlyphBorderColor", Me.StringFromColor(drow.colCornerGlyphBorderColor))
+            RegistryNewKey.SetValue("GlyphEditColor", Me.StringFromColor(drow.colGlyphEditColor))
+            RegistryNewKey.SetValue("GlyphEditBorderColor", Me.StringFromColor(drow.colGlyphEditBorderColor))
+            RegistryNewKey.SetValue("GlyphBorderColor", Me.StringFromColor(drow.colGlyphBorderColor))
+            RegistryNewKey.SetValue("TransientSurfaceColor", Me.StringFromColor(drow.colTransientSurfaceColor))
+            RegistryNewKey.SetValue("FlatPatternWireColor", Me.StringFromColor(drow.colFlatPatternWireColor))
+            RegistryNewKey.SetValue("PunchWireColor", Me.StringFromColor(drow.colPunchWireColor))
+            RegistryNewKey.SetValue("RollWireColor", Me.StringFromColor(drow.colRollWireColor))
+            'Version 10 additions
+            RegistryNewKey.SetValue("TertiarySelectColor", Me.StringFromColor(drow.colTertiarySelectColor))
+            RegistryNewKey.SetValue("ConstructionFaceColor", Me.StringFromColor(drow.colConstructionFaceColor))
+            RegistryNewKey.SetValue("ConstructionEdgeColor", Me.StringFromColor(drow.colConstructionEdgeColor))
+            RegistryNewKey.SetValue("InteroperabilityMatchedColor", Me.StringFromColor(drow.colInteroperabilityMatchedColor))
+            RegistryNewKey.SetValue("InteroperabilityUpdatedColor", Me.StringFromColor(drow.colInteroperabilityUpdatedColor))
+            RegistryNewKey.SetValue("InteroperabilityDeletedColor", Me.StringFromColor(drow.colInteroperabilityDeletedColor))
+            RegistryNewKey.SetValue("InteroperabilityOrphanedColor", Me.StringFromColor(drow.colInteroperabilityOrphanedColor))
+            'added in version 10
+            RegistryNewKey.Close()
+        Next
+    End Sub
+
+    Private Sub cbProductList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbProductList.SelectedIndexChanged
+        ' Reloads the table from the registry for the newly chosen version, so edits not yet
+        ' written for the previous version are dropped.
+        Me.ReadColorSchemes(cbProductList.GetItemText(cbProductList.SelectedItem))
+        ' The list is rebuilt from the table so that its order matches the row order.
+        Me.lstSchemeList.Items.Clear()
+        For i As Integer = 0 To dsSchemeColor.ColorScheme.Rows.Count - 1
+            Dim Name As String = dsSchemeColor.ColorScheme.Rows(i)("colSchemeName").ToString
+            ' The scheme key name is turned into a whole number with no decimals, no digit
+            ' grouping and no leading zero, so names like "3" and "12" match the cases below. The
+            ' name must be numeric for this conversion.
+            Dim SchemeName As String = FormatNumber(Name, 0, TriState.False, TriState.False, TriState.False)
+            Select Case SchemeName
+                Case "3"
+                    Me.lstSchemeList.Items.Add("System(3) - Forest")
+                Case "4"
+                    Me.lstSchemeList.Items.Add("System(4) - High Contrast")
+                Case "7"
+                    Me.lstSchemeList.Items.Add("System(7) - Presentation")
+                Case "9"
+                    Me.lstSchemeList.Items.Add("System(9) - Sky")
+                Case "5"
+                    Me.lstSchemeList.Items.Add("System(5) - Millennium")
+                Case "12"
+                    Me.lstSchemeList.Items.Add("System(12) - Wonderland")
+                Case "10"
+                    Me.lstSchemeList.Items.Add("System(10) - Winter Day")
+                Case "11"
+                    Me.lstSchemeList.Items.Add("System(11) - Winter Night")
+                Case "1"
+                    Me.lstSchemeList.Items.Add("System(1) - Deep Blue")
+                ' Names with no fixed label show as stored, and still add exactly one item, which
+                ' keeps the list aligned with the table rows.
+                Case Else
+                    Me.lstSchemeList.Items.Add(dsSchemeColor.ColorScheme.Rows(i)("colSchemeName"))
+            End Select
+        Next
+        ' Selecting the first item moves the binding to the first row through
+        ' lstSchemeList_SelectedIndexChanged.
+        Me.lstSchemeList.SelectedIndex = 0
+        Me.rad3DDocument.Checked = True
+    End Sub
+
+    Private Function ColorFromString(ByVal ColorString As String) As Integer
+        ' GetValue returns Nothing when the scheme has no such value. It is then loaded as ARGB 0,
+        ' with all channels zero, including alpha.
+        If ColorString Is Nothing Then
+            Return (System.Drawing.Color.FromArgb(0, 0, 0, 0).ToArgb)
+        End If
+        Dim colorarray As String() = ColorString.Split(","c)
+
+        ' Each registry component is a fraction from 0 to 1 in the order red, green, blue, alpha,
+        ' and is scaled to 0-255. For example "1,0.5,0,1" gives R=255, G=CInt(127.5)=128 (CInt
+        ' rounds halves to even), B=0, A=255. Val always reads "." as the decimal point, whatever
+        ' the culture. Math.Abs drops a minus sign, so every component must lie between -1 and 1,
+        ' or FromArgb raises ArgumentException. A string with fewer than four comma-separated
+        ' parts fails on the array index.
+        Dim Red As Integer = Math.Abs(CInt(Val(colorarray(0)) * 255))
+        Dim Green As Integer = Math.Abs(CInt(Val(colorarray(1)) * 255))
+        Dim Blue As Integer = Math.Abs(CInt(Val(colorarray(2)) * 255))
+        Dim Alpha As Integer = Math.Abs(CInt(Val(colorarray(3)) * 255))
+        Dim TempColor As System.Drawing.Color = System.Drawing.Color.FromArgb(Alpha, Red, Green, Blue)
+        Return (TempColor.ToArgb)
+    End Function
+
+    Private Function StringFromColor(ByVal ColorInteger As Integer) As String
+        Dim TempColor As System.Drawing.Color = System.Drawing.Color.FromArgb(ColorInteger)
+        ' Writes the inverse of ColorFromString in the same order, red, green, blue, alpha, so
+        ' alpha comes last here even though the integer holds it first. For example R=255, G=128,
+        ' B=0, A=255 gives "1,0.5019608,0,1". A component read as 0.5 comes back as 128/255, so a
+        ' read and write cycle can change the stored text even if the colour was never edited.
+        Return CSng(TempColor.R / 255).ToString & "," & CSng(TempColor.G / 255).ToString & "," & CSng(TempColor.B / 255).ToString & "," & CSng(TempColor.A / 255).ToString
+    End Function
+
+    Private Sub lstSchemeList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstSchemeList.SelectedIndexChanged
+        Dim m_colorscheme As XMLSchemaColor.ColorSchemeDataTable = dsSchemeColor.ColorScheme
+        ' This assumes list index i shows table row i, so the editors bound to the table move to
+        ' the chosen scheme's row. Any change to how the list is filled must keep one item per
+        ' row, in row order.
+        Me.BindingContext(dsSchemeColor.ColorScheme).Position = lstSchemeList.SelectedIndex
+        SetEditTargetType()
+    End Sub
+
+End Class
