@@ -21,9 +21,9 @@ Partial Public Class FColorSchemeEditor
         'Get Subkeys underneath inventor
         Dim SubKeys As String() = InventorKey.GetSubKeyNames
         ' Only subkeys named RegistryVersion... are offered as versions, and other subkeys under
-        ' the Inventor key are skipped.
-        For i As Integer = 1 To SubKeys.GetUpperBound(0)
-            If SubKeys(i).StartsWith("RegistryVersion") Then
+        ' the Inventor key are skipped. Registry names are compared without case.
+        For i As Integer = 0 To SubKeys.GetUpperBound(0)
+            If SubKeys(i).StartsWith("RegistryVersion", StringComparison.OrdinalIgnoreCase) Then
                 ' "RegistryVersion" is 15 characters, so Substring(15) is the text after the
                 ' prefix. Val reads its leading number, for example "RegistryVersion10.0" gives
                 ' 10.0. A suffix that does not start with a number gives 0 and is filtered out
@@ -262,10 +262,10 @@ Partial Public Class FColorSchemeEditor
         Me.lstSchemeList.Items.Clear()
         For i As Integer = 0 To dsSchemeColor.ColorScheme.Rows.Count - 1
             Dim Name As String = dsSchemeColor.ColorScheme.Rows(i)("colSchemeName").ToString
-            ' The scheme key name is turned into a whole number with no decimals, no digit
-            ' grouping and no leading zero, so names like "3" and "12" match the cases below. The
-            ' name must be numeric for this conversion.
-            Dim SchemeName As String = FormatNumber(Name, 0, TriState.False, TriState.False, TriState.False)
+            ' A numeric scheme key name is turned into a whole number with no decimals, no digit
+            ' grouping and no leading zero, so names like "3" and "12" match the cases below. Other
+            ' names are kept as they are.
+            Dim SchemeName As String = If(IsNumeric(Name), FormatNumber(Name, 0, TriState.False, TriState.False, TriState.False), Name)
             Select Case SchemeName
                 Case "3"
                     Me.lstSchemeList.Items.Add("System(3) - Forest")
