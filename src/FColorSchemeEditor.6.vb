@@ -13,7 +13,7 @@ Partial Public Class FColorSchemeEditor
                 ' preview.
                 If Me.BindingContext(Me.dsSchemeColor.ColorScheme).Position <> -1 Then
                     ' The 3D view previews colScreenColor, and the 2D view previews
-                    ' col2DSheetColor.
+                    ' col2DScreenColor.
                     Me.SetBackgroundColor(CType(Me.BindingContext(Me.dsSchemeColor.ColorScheme).Current.row, XMLSchemaColor.ColorSchemeRow).colScreenColor)
                 End If
             Else
@@ -21,7 +21,7 @@ Partial Public Class FColorSchemeEditor
                 gridColorScheme.Rows(0).Visible = True
                 gridColorScheme.Rows(1).Visible = False
                 If Me.BindingContext(Me.dsSchemeColor.ColorScheme).Position <> -1 Then
-                    Me.SetBackgroundColor(CType(Me.BindingContext(Me.dsSchemeColor.ColorScheme).Current.row, XMLSchemaColor.ColorSchemeRow).col2DSheetColor)
+                    Me.SetBackgroundColor(CType(Me.BindingContext(Me.dsSchemeColor.ColorScheme).Current.row, XMLSchemaColor.ColorSchemeRow).col2DScreenColor)
                 End If
             End If
         Catch ex As Exception
