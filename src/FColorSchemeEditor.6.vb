@@ -211,8 +211,9 @@ Partial Public Class FColorSchemeEditor
     Private Sub mnuImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuImport.Click
         Me.OpenFileDialog.Filter = "Registry Files |*.reg"
         If Me.OpenFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' The file is opened through its shell association, and the grid is not reloaded here.
-            System.Diagnostics.Process.Start(Me.OpenFileDialog.FileName)
+            ' regedit applies the file to the registry, as the .reg association does, and the grid
+            ' is not reloaded here.
+            System.Diagnostics.Process.Start("regedit", """" & Me.OpenFileDialog.FileName & """")
         End If
     End Sub
 
