@@ -126,13 +126,11 @@ Namespace DevExpress.XtraVerticalGrid
             End If
             If newManager Is manager Then Return
             If manager IsNot Nothing Then
-                RemoveHandler manager.PositionChanged, AddressOf DataChanged
                 RemoveHandler manager.CurrentChanged, AddressOf DataChanged
                 RemoveHandler CType(manager.List, IBindingList).ListChanged, AddressOf ListChanged
             End If
             manager = newManager
             If manager IsNot Nothing Then
-                AddHandler manager.PositionChanged, AddressOf DataChanged
                 AddHandler manager.CurrentChanged, AddressOf DataChanged
                 AddHandler CType(manager.List, IBindingList).ListChanged, AddressOf ListChanged
             End If

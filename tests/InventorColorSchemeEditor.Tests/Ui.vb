@@ -24,10 +24,6 @@ Friend Class DialogAnswers
         answers.Enqueue(action)
     End Sub
 
-    Public Sub Skip(ByVal form As Form)
-        answered.Add(form)
-    End Sub
-
     Public Sub ThrowIfFailed()
         Dim failed As Exception = failure
         failure = Nothing
