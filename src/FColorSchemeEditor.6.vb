@@ -218,7 +218,7 @@ Partial Public Class FColorSchemeEditor
     End Sub
 
     Private Sub mnuRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRefresh.Click
-        Me.ReadColorSchemes(Me.cbProductList.GetItemText(Me.cbProductList.SelectedItem))
+        Me.cbProductList_SelectedIndexChanged(sender, e)
     End Sub
 
 End Class

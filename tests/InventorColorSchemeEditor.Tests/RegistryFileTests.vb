@@ -48,9 +48,14 @@ Public Class RegistryFileTests
             Assert.Equal("0,1,0,1", ReadValue("RegistryVersion11.0", shown, "ScreenColor"))
             Assert.Equal(3, ReadValue("RegistryVersion11.0", "4", "3DThinLine"))
 
+            ' Refresh rebuilds the list, so the added scheme can be chosen and each label shows its
+            ' own scheme's values.
             editor.Click(editor.Menu("File", "Refresh"))
+            Assert.Contains("System(4) - High Contrast", editor.Schemes.Items.Cast(Of String)())
+            editor.ChooseScheme("System(4) - High Contrast")
+            Assert.Equal(Color.FromArgb(255, 0, 0), editor.Cell("rowcolScreenColor").BackColor)
+            editor.ChooseScheme(If(shown = "12", "System(12) - Wonderland", "System(7) - Presentation"))
             Assert.Equal(Color.FromArgb(0, 255, 0), editor.Cell("rowcolScreenColor").BackColor)
-            Assert.Contains("4", editor.Table.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("colSchemeName"))))
         End Using
     End Sub
 
