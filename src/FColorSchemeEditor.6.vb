@@ -75,6 +75,7 @@ Partial Public Class FColorSchemeEditor
             Me.lstSchemeList.Items.Add(t.txtNewColorStyleName.Text)
             Me.lstSchemeList.SelectedIndex = Me.lstSchemeList.Items.Count - 1
         End If
+        t.Dispose()
     End Sub
 
     Private Sub gridColorScheme_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraVerticalGrid.Events.FocusedRowChangedEventArgs) Handles gridColorScheme.FocusedRowChanged

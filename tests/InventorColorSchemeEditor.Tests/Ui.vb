@@ -52,7 +52,8 @@ Friend Class DialogAnswers
     End Sub
 
     ''' <summary>
-    ''' Disposes the windows that were answered, which the program leaves to the finalizer.
+    ''' Disposes the windows that were answered; the program leaves the about box and the message
+    ''' boxes to the finalizer.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         answerTimer.Dispose()

@@ -70,8 +70,10 @@ Public Class VersionAndSchemeTests
         Using editor As New Editor
             editor.ChooseVersion("RegistryVersion10.0")
             Dim refused As Boolean
+            Dim added As Form = Nothing
             editor.Click(editor.Find(Of Button)("SimpleButton1"),
                 Sub(dialog)
+                    added = dialog
                     ClickButton(dialog, "OK")
                     Assert.True(refused)
                     Assert.True(dialog.Visible)
@@ -82,6 +84,7 @@ Public Class VersionAndSchemeTests
                     refused = True
                     ClickButton(message, "OK")
                 End Sub)
+            Assert.True(added.IsDisposed)
             Assert.Equal("Dusk", editor.Schemes.SelectedItem)
             Assert.Equal("Dusk", editor.Table.Rows(editor.Schemes.SelectedIndex)("colSchemeName"))
 
