@@ -17,6 +17,8 @@ Partial Public Class FColorSchemeEditor
 
         'Get Key of Inventor Stuff
         Dim InventorKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Autodesk\Inventor")
+        ' Without the key there is no version to list, and the window stays empty.
+        If InventorKey Is Nothing Then Exit Sub
 
         'Get Subkeys underneath inventor
         Dim SubKeys As String() = InventorKey.GetSubKeyNames
@@ -37,10 +39,11 @@ Partial Public Class FColorSchemeEditor
                 End If
             End If
         Next
+        InventorKey.Close()
 
         ' Setting the index raises SelectedIndexChanged, which loads the schemes of the first
-        ' listed version.
-        cbProductList.SelectedIndex = 0
+        ' listed version, where one is listed.
+        If cbProductList.Items.Count > 0 Then cbProductList.SelectedIndex = 0
     End Sub
 
     ''' <summary>
@@ -76,7 +79,8 @@ Partial Public Class FColorSchemeEditor
                 m_Row.col2DSheetColor = Me.ColorFromString(SchemeKey.GetValue("2DSheetColor"))
                 m_Row.col2DTopScreenColor = Me.ColorFromString(SchemeKey.GetValue("2DTopScreenColor"))
                 ' The line weights and the texture path below are copied as stored, without colour
-                ' conversion, and are written back the same way.
+                ' conversion, and are written back the same way. A missing texture path is read as
+                ' empty text, the column's default.
                 m_Row.col3DThickLine = SchemeKey.GetValue("3DThickLine")
                 m_Row.col3DThinLine = SchemeKey.GetValue("3DThinLine")
                 m_Row.colAddPreviewColor = Me.ColorFromString(SchemeKey.GetValue("AddPreviewColor"))
@@ -94,7 +98,7 @@ Partial Public Class FColorSchemeEditor
                 m_Row.colDOFFreeColor = Me.ColorFromString(SchemeKey.GetValue("DOFFreeColor"))
                 m_Row.colDrivenDimensionColor = Me.ColorFromString(SchemeKey.GetValue("DrivenDimensionColor"))
                 m_Row.colEnabledInactiveComponentColor = Me.ColorFromString(SchemeKey.GetValue("EnabledInactiveComponentColor"))
-                m_Row.colEnvironmentTexturePath = SchemeKey.GetValue("EnvironmentTexturePath")
+                m_Row.colEnvironmentTexturePath = SchemeKey.GetValue("EnvironmentTexturePath", "")
                 m_Row.colFullConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("FullConstrainConstructionColor"))
                 m_Row.colFullConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("FullConstrainCurveColor"))
                 m_Row.colGridColor = Me.ColorFromString(SchemeKey.GetValue("GridColor"))
@@ -295,8 +299,8 @@ Partial Public Class FColorSchemeEditor
             End Select
         Next
         ' Selecting the first item moves the binding to the first row through
-        ' lstSchemeList_SelectedIndexChanged.
-        Me.lstSchemeList.SelectedIndex = 0
+        ' lstSchemeList_SelectedIndexChanged. A version without schemes selects none.
+        If Me.lstSchemeList.Items.Count > 0 Then Me.lstSchemeList.SelectedIndex = 0
         Me.rad3DDocument.Checked = True
     End Sub
 
@@ -328,7 +332,8 @@ Partial Public Class FColorSchemeEditor
         ' alpha comes last here even though the integer holds it first. For example R=255, G=128,
         ' B=0, A=255 gives "1,0.5019608,0,1". A component read as 0.5 comes back as 128/255, so a
         ' read and write cycle can change the stored text even if the colour was never edited.
-        Return CSng(TempColor.R / 255).ToString & "," & CSng(TempColor.G / 255).ToString & "," & CSng(TempColor.B / 255).ToString & "," & CSng(TempColor.A / 255).ToString
+        ' The fractions are written with a decimal point whatever the culture, as Val reads them.
+        Return CSng(TempColor.R / 255).ToString(Globalization.CultureInfo.InvariantCulture) & "," & CSng(TempColor.G / 255).ToString(Globalization.CultureInfo.InvariantCulture) & "," & CSng(TempColor.B / 255).ToString(Globalization.CultureInfo.InvariantCulture) & "," & CSng(TempColor.A / 255).ToString(Globalization.CultureInfo.InvariantCulture)
     End Function
 
     Private Sub lstSchemeList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstSchemeList.SelectedIndexChanged

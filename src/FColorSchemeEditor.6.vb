@@ -107,9 +107,8 @@ Partial Public Class FColorSchemeEditor
         If Me.BindingContext(Me.dsSchemeColor.ColorScheme).Position <> -1 Then
             Me.ColorDialog.Color = Me.pbColor.BackColor
             If Me.ColorDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' The dialog has no alpha channel, so the chosen color comes back opaque and
-                ' replaces the stored alpha.
-                Me.pbColor.BackColor = Me.ColorDialog.Color
+                ' The dialog has no alpha channel, so the chosen color takes the slider's alpha.
+                Me.pbColor.BackColor = System.Drawing.Color.FromArgb(Me.trkAlpha.Value, Me.ColorDialog.Color)
                 'write color to dataset
                 Me.BindingContext(Me.dsSchemeColor.ColorScheme).Current.row(Me.gridColorScheme.FocusedRow.Properties.FieldName) = Me.pbColor.BackColor.ToArgb
                 If Me.gridColorScheme.FocusedRow.Properties.FieldName = "colScreenColor" Then
@@ -156,6 +155,8 @@ Partial Public Class FColorSchemeEditor
     End Sub
 
     Private Sub cmdRemove_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdRemove.Click
+        ' With no current scheme row there is nothing to remove.
+        If Me.BindingContext(Me.dsSchemeColor.ColorScheme).Position = -1 Then Exit Sub
         ' The key path is under the current user and built from the product chosen in the combo
         ' box.
         Dim strSchemeBasePath As String = "Software\Autodesk\Inventor\" & Me.cbProductList.GetItemText(Me.cbProductList.SelectedItem) & "\System\Preferences\ColorSchemes\Schemes"
@@ -181,6 +182,7 @@ Partial Public Class FColorSchemeEditor
             Try
                 RegColorSchemeKEY = Registry.CurrentUser.OpenSubKey(strSchemeBasePath, True)
                 RegColorSchemeKEY.DeleteSubKeyTree(strRegSubKey)
+                RegColorSchemeKEY.Close()
             Catch ex As Exception
 
             End Try

@@ -77,11 +77,11 @@ Public Class EditingTests
 
         Dim picked As New List(Of Color)
         editor.Click(Swatch, PickColor(10, picked))
-        Dim chosen As Color = Color.FromArgb(255, picked.Single())
+        Dim chosen As Color = Color.FromArgb(51, picked.Single())
         Assert.Equal(chosen, editor.Cell("rowcolHighlightColor").BackColor)
 
         editor.Click(editor.Find(Of Button)("cmdWrite"))
-        Assert.Equal(String.Join(",", {chosen.R / 255, chosen.G / 255, chosen.B / 255}.Select(Function(c) CSng(c).ToString())) & ",1",
+        Assert.Equal(String.Join(",", {chosen.R / 255, chosen.G / 255, chosen.B / 255}.Select(Function(c) CSng(c).ToString())) & ",0.2",
                      ReadValue("RegistryVersion10.0", "3", "HighlightColor"))
     End Sub
 

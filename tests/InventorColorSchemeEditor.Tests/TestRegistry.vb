@@ -22,12 +22,10 @@ Friend Module TestRegistry
     End Sub
 
     ''' <summary>
-    ''' Writes a scheme's values, given as name and value in turn. Every scheme has a texture path,
-    ''' as the program needs.
+    ''' Writes a scheme's values, given as name and value in turn.
     ''' </summary>
     Public Sub WriteScheme(ByVal version As String, ByVal scheme As String, ByVal ParamArray values As Object())
         Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(SchemesKey(version) & "\" & scheme)
-            key.SetValue("EnvironmentTexturePath", "")
             For i As Integer = 0 To values.Length - 1 Step 2
                 key.SetValue(CStr(values(i)), values(i + 1))
             Next

@@ -62,6 +62,9 @@ Public Class VersionAndSchemeTests
             Assert.Empty(editor.Schemes.Items)
             Assert.Equal(0, editor.Table.Rows.Count)
             Assert.Equal("", editor.Cell("rowcolEnvironmentTexturePath").Text)
+
+            editor.Click(editor.Find(Of Button)("cmdRemove"))
+            Assert.Equal(0, editor.Table.Rows.Count)
         End Using
     End Sub
 
@@ -115,21 +118,28 @@ Public Class VersionAndSchemeTests
     End Sub
 
     ''' <summary>
-    ''' Colors go back as "r,g,b,a" fractions, a missing one as transparent black; numbers and text
-    ''' as they were.
+    ''' Colors go back as "r,g,b,a" fractions with a decimal point, also where the culture writes a
+    ''' comma; a missing color as transparent black; numbers and text as they were.
     ''' </summary>
     <Fact>
     Public Sub WriteStoresEverySchemeOfTheVersion()
-        Using editor As New Editor
-            editor.ChooseVersion("RegistryVersion10.0")
-            editor.Click(editor.Find(Of Button)("cmdWrite"))
-        End Using
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Using editor As New Editor
+                editor.ChooseVersion("RegistryVersion10.0")
+                editor.Click(editor.Find(Of Button)("cmdWrite"))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         Assert.Equal("1,0.5019608,0,1", ReadValue("RegistryVersion10.0", "3", "ScreenColor"))
         Assert.Equal("0,1,0,0.2", ReadValue("RegistryVersion10.0", "3", "HighlightColor"))
         Assert.Equal("0,0,0,0", ReadValue("RegistryVersion10.0", "3", "GridColor"))
         Assert.Equal(4, ReadValue("RegistryVersion10.0", "3", "3DThickLine"))
         Assert.Equal("C:\Textures\sky.dds", ReadValue("RegistryVersion10.0", "3", "EnvironmentTexturePath"))
         Assert.Equal("0,0,0.2,1", ReadValue("RegistryVersion10.0", "Night Shift", "ScreenColor"))
+        Assert.Equal("", ReadValue("RegistryVersion10.0", "Night Shift", "EnvironmentTexturePath"))
         Assert.Null(ReadValue("RegistryVersion11.0", "12", "GridColor"))
     End Sub
 
