@@ -62,19 +62,6 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
 
-        ''' <summary>
-        ''' An index past the last item selects nothing, so selecting the first item of an empty
-        ''' list leaves the list as it is.
-        ''' </summary>
-        Public Shadows Property SelectedIndex As Integer
-            Get
-                Return MyBase.SelectedIndex
-            End Get
-            Set(ByVal value As Integer)
-                If value < Items.Count Then MyBase.SelectedIndex = value
-            End Set
-        End Property
-
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
             If Appearance.Options.UseFont Then Font = Appearance.Font
