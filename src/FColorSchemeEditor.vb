@@ -1,4 +1,15 @@
+Option Strict Off
+Option Explicit On
+
 Imports System.Math
+Imports Microsoft.Win32
+Imports System.Windows.Forms
+Imports DevExpress.XtraVerticalGrid
+Imports DevExpress.XtraVerticalGrid.Rows
+Imports DevExpress.XtraVerticalGrid.Events
+Imports DevExpress.XtraEditors
+Imports DevExpress.Utils.Menu
+Imports DevExpress.Utils
 
 Partial Public Class FColorSchemeEditor
     Inherits System.Windows.Forms.Form
