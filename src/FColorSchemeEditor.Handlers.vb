@@ -57,7 +57,7 @@ Partial Public Class FColorSchemeEditor
         Me.WriteColorSchemes(Me.cbProductList.GetItemText(Me.cbProductList.SelectedItem))
     End Sub
 
-    Private Sub SimpleButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SimpleButton1.Click
+    Private Sub cmdAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdAdd.Click
         Dim t As New FAddColorScheme
         If t.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim NewDataTableRow As XMLSchemaColor.ColorSchemeRow

@@ -55,7 +55,7 @@ Partial Public Class FColorSchemeEditor
     Friend WithEvents dsSchemeColor As XMLSchemaColor
 
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmdAdd As DevExpress.XtraEditors.SimpleButton
     ''' <summary>
     ''' Private rather than Friend, so only this class can reach the scheme list, the grid and its
     ''' repository editors. Other code in the assembly cannot reach them.

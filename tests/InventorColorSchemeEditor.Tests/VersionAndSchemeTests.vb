@@ -74,7 +74,7 @@ Public Class VersionAndSchemeTests
             editor.ChooseVersion("RegistryVersion10.0")
             Dim refused As Boolean
             Dim added As Form = Nothing
-            editor.Click(editor.Find(Of Button)("SimpleButton1"),
+            editor.Click(editor.Find(Of Button)("cmdAdd"),
                 Sub(dialog)
                     added = dialog
                     ClickButton(dialog, "OK")
