@@ -49,119 +49,119 @@ Partial Public Class FColorSchemeEditor
     ''' <summary>
     ''' Rebuilds the ColorScheme table from the registry schemes of the given version subkey.
     ''' </summary>
-    Private Sub ReadColorSchemes(ByVal PRoduct As String)
-        Dim m_colorscheme As XMLSchemaColor.ColorSchemeDataTable = dsSchemeColor.ColorScheme
-        Dim m_Row As XMLSchemaColor.ColorSchemeRow
+    Private Sub ReadColorSchemes(ByVal Product As String)
+        Dim ColorSchemeTable As XMLSchemaColor.ColorSchemeDataTable = dsSchemeColor.ColorScheme
+        Dim SchemeRow As XMLSchemaColor.ColorSchemeRow
         ' Clears the rows of the previous version, so switching versions never mixes schemes from
         ' two versions.
-        m_colorscheme.Rows.Clear()
+        ColorSchemeTable.Rows.Clear()
 
-        Dim RegistryCurrentUser As Microsoft.Win32.RegistryKey
-        Dim registrycurrentuserkey As String = "Software\Autodesk\Inventor\" & PRoduct & "\System\Preferences\ColorSchemes\Schemes"
+        Dim SchemesKey As Microsoft.Win32.RegistryKey
+        Dim SchemesKeyPath As String = "Software\Autodesk\Inventor\" & Product & "\System\Preferences\ColorSchemes\Schemes"
 
-        RegistryCurrentUser = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(registrycurrentuserkey)
+        SchemesKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(SchemesKeyPath)
         ' A version without a Schemes key leaves the table empty.
-        If Not RegistryCurrentUser Is Nothing Then
-            Dim schemes As String() = RegistryCurrentUser.GetSubKeyNames
+        If Not SchemesKey Is Nothing Then
+            Dim schemes As String() = SchemesKey.GetSubKeyNames
             ' Each subkey under Schemes becomes one row, and the subkey name is kept as the scheme
             ' name used when writing back.
             For i As Integer = 0 To schemes.GetUpperBound(0)
                 ' The scheme key is opened once and closed below, so that a later read sees what
                 ' another program, such as regedit, has changed meanwhile.
-                Dim SchemeKey As Microsoft.Win32.RegistryKey = RegistryCurrentUser.OpenSubKey(schemes(i))
-                m_Row = m_colorscheme.NewRow
-                m_Row.colSchemeName = schemes(i)
-                m_Row.col2DBottomScreenColor = Me.ColorFromString(SchemeKey.GetValue("2DBottomScreenColor"))
-                m_Row.col2DHighlightColor = Me.ColorFromString(SchemeKey.GetValue("2DHighlightColor"))
-                m_Row.col2DPrimarySelectColor = Me.ColorFromString(SchemeKey.GetValue("2DPrimarySelectColor"))
-                m_Row.col2DScreenColor = Me.ColorFromString(SchemeKey.GetValue("2DScreenColor"))
-                m_Row.col2DSheetBorderColor = Me.ColorFromString(SchemeKey.GetValue("2DSheetBorderColor"))
-                m_Row.col2DSheetColor = Me.ColorFromString(SchemeKey.GetValue("2DSheetColor"))
-                m_Row.col2DTopScreenColor = Me.ColorFromString(SchemeKey.GetValue("2DTopScreenColor"))
+                Dim SchemeKey As Microsoft.Win32.RegistryKey = SchemesKey.OpenSubKey(schemes(i))
+                SchemeRow = ColorSchemeTable.NewRow
+                SchemeRow.colSchemeName = schemes(i)
+                SchemeRow.col2DBottomScreenColor = Me.ColorFromString(SchemeKey.GetValue("2DBottomScreenColor"))
+                SchemeRow.col2DHighlightColor = Me.ColorFromString(SchemeKey.GetValue("2DHighlightColor"))
+                SchemeRow.col2DPrimarySelectColor = Me.ColorFromString(SchemeKey.GetValue("2DPrimarySelectColor"))
+                SchemeRow.col2DScreenColor = Me.ColorFromString(SchemeKey.GetValue("2DScreenColor"))
+                SchemeRow.col2DSheetBorderColor = Me.ColorFromString(SchemeKey.GetValue("2DSheetBorderColor"))
+                SchemeRow.col2DSheetColor = Me.ColorFromString(SchemeKey.GetValue("2DSheetColor"))
+                SchemeRow.col2DTopScreenColor = Me.ColorFromString(SchemeKey.GetValue("2DTopScreenColor"))
                 ' The line weights and the texture path below are copied as stored, without colour
                 ' conversion, and are written back the same way. A missing texture path is read as
                 ' empty text, the column's default.
-                m_Row.col3DThickLine = SchemeKey.GetValue("3DThickLine")
-                m_Row.col3DThinLine = SchemeKey.GetValue("3DThinLine")
-                m_Row.colAddPreviewColor = Me.ColorFromString(SchemeKey.GetValue("AddPreviewColor"))
-                m_Row.colBackgroundComponentColor = Me.ColorFromString(SchemeKey.GetValue("BackgroundComponentColor"))
-                m_Row.colBBoxEdgeColor = Me.ColorFromString(SchemeKey.GetValue("BBoxEdgeColor"))
-                m_Row.colBBoxShadedColor = Me.ColorFromString(SchemeKey.GetValue("BBoxShadedColor"))
-                m_Row.colBottomScreenColor = Me.ColorFromString(SchemeKey.GetValue("BottomScreenColor"))
-                m_Row.colConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainConstructionColor"))
-                m_Row.colConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainConstructionColor"))
-                m_Row.colConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainCurveColor"))
-                m_Row.colConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainCurveColor"))
-                m_Row.colCutPreviewColor = Me.ColorFromString(SchemeKey.GetValue("CutPreviewColor"))
-                m_Row.colDimensionColor = Me.ColorFromString(SchemeKey.GetValue("DimensionColor"))
-                m_Row.colDOFFixedColor = Me.ColorFromString(SchemeKey.GetValue("DOFFixedColor"))
-                m_Row.colDOFFreeColor = Me.ColorFromString(SchemeKey.GetValue("DOFFreeColor"))
-                m_Row.colDrivenDimensionColor = Me.ColorFromString(SchemeKey.GetValue("DrivenDimensionColor"))
-                m_Row.colEnabledInactiveComponentColor = Me.ColorFromString(SchemeKey.GetValue("EnabledInactiveComponentColor"))
-                m_Row.colEnvironmentTexturePath = SchemeKey.GetValue("EnvironmentTexturePath", "")
-                m_Row.colFullConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("FullConstrainConstructionColor"))
-                m_Row.colFullConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("FullConstrainCurveColor"))
-                m_Row.colGridColor = Me.ColorFromString(SchemeKey.GetValue("GridColor"))
-                m_Row.colHighlightColor = Me.ColorFromString(SchemeKey.GetValue("HighlightColor"))
-                m_Row.colIntersectPreviewColor = Me.ColorFromString(SchemeKey.GetValue("IntersectPreviewColor"))
-                m_Row.colMeasureColor = Me.ColorFromString(SchemeKey.GetValue("MeasureColor"))
-                m_Row.colOverConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("OverConstrainConstructionColor"))
-                m_Row.colOverConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("OverConstrainCurveColor"))
-                m_Row.colPrimarySelectColor = Me.ColorFromString(SchemeKey.GetValue("PrimarySelectColor"))
-                m_Row.colReferenceCurveColor = Me.ColorFromString(SchemeKey.GetValue("ReferenceCurveColor"))
-                m_Row.colReticleColor = Me.ColorFromString(SchemeKey.GetValue("ReticleColor"))
-                m_Row.colScreenColor = Me.ColorFromString(SchemeKey.GetValue("ScreenColor"))
-                m_Row.colSecondarySelectColor = Me.ColorFromString(SchemeKey.GetValue("SecondarySelectColor"))
-                m_Row.colSickColor = Me.ColorFromString(SchemeKey.GetValue("SickColor"))
-                m_Row.colSketchPreviewColor = Me.ColorFromString(SchemeKey.GetValue("SketchPreviewColor"))
-                m_Row.colTopScreenColor = Me.ColorFromString(SchemeKey.GetValue("TopScreenColor"))
-                m_Row.colTriadOriginColor = Me.ColorFromString(SchemeKey.GetValue("TriadOriginColor"))
-                m_Row.colTriadUnselectableColor = Me.ColorFromString(SchemeKey.GetValue("TriadUnselectableColor"))
-                m_Row.colTriadXColor = Me.ColorFromString(SchemeKey.GetValue("TriadXColor"))
-                m_Row.colTriadYColor = Me.ColorFromString(SchemeKey.GetValue("TriadYColor"))
-                m_Row.colTriadZColor = Me.ColorFromString(SchemeKey.GetValue("TriadZColor"))
-                m_Row.colUnderConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("UnderConstrainConstructionColor"))
-                m_Row.colUnderConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("UnderConstrainCurveColor"))
-                m_Row.colWorkFeatureColor = Me.ColorFromString(SchemeKey.GetValue("WorkFeatureColor"))
-                m_Row.colInclusiveSelectionColor = Me.ColorFromString(SchemeKey.GetValue("InclusiveSelectionColor"))
-                m_Row.colExclusiveSelectionColor = Me.ColorFromString(SchemeKey.GetValue("ExclusiveSelectionColor"))
-                m_Row.colWorkPlaneColor = Me.ColorFromString(SchemeKey.GetValue("WorkPlaneColor"))
-                m_Row.colWorkPlaneBackColor = Me.ColorFromString(SchemeKey.GetValue("WorkPlaneBackColor"))
-                m_Row.colSupplementalSelectColor = Me.ColorFromString(SchemeKey.GetValue("SupplementalSelectColor"))
-                m_Row.colAuxiliarySelectColor = Me.ColorFromString(SchemeKey.GetValue("AuxiliarySelectColor"))
+                SchemeRow.col3DThickLine = SchemeKey.GetValue("3DThickLine")
+                SchemeRow.col3DThinLine = SchemeKey.GetValue("3DThinLine")
+                SchemeRow.colAddPreviewColor = Me.ColorFromString(SchemeKey.GetValue("AddPreviewColor"))
+                SchemeRow.colBackgroundComponentColor = Me.ColorFromString(SchemeKey.GetValue("BackgroundComponentColor"))
+                SchemeRow.colBBoxEdgeColor = Me.ColorFromString(SchemeKey.GetValue("BBoxEdgeColor"))
+                SchemeRow.colBBoxShadedColor = Me.ColorFromString(SchemeKey.GetValue("BBoxShadedColor"))
+                SchemeRow.colBottomScreenColor = Me.ColorFromString(SchemeKey.GetValue("BottomScreenColor"))
+                SchemeRow.colConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainConstructionColor"))
+                SchemeRow.colConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainConstructionColor"))
+                SchemeRow.colConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainCurveColor"))
+                SchemeRow.colConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainCurveColor"))
+                SchemeRow.colCutPreviewColor = Me.ColorFromString(SchemeKey.GetValue("CutPreviewColor"))
+                SchemeRow.colDimensionColor = Me.ColorFromString(SchemeKey.GetValue("DimensionColor"))
+                SchemeRow.colDOFFixedColor = Me.ColorFromString(SchemeKey.GetValue("DOFFixedColor"))
+                SchemeRow.colDOFFreeColor = Me.ColorFromString(SchemeKey.GetValue("DOFFreeColor"))
+                SchemeRow.colDrivenDimensionColor = Me.ColorFromString(SchemeKey.GetValue("DrivenDimensionColor"))
+                SchemeRow.colEnabledInactiveComponentColor = Me.ColorFromString(SchemeKey.GetValue("EnabledInactiveComponentColor"))
+                SchemeRow.colEnvironmentTexturePath = SchemeKey.GetValue("EnvironmentTexturePath", "")
+                SchemeRow.colFullConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("FullConstrainConstructionColor"))
+                SchemeRow.colFullConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("FullConstrainCurveColor"))
+                SchemeRow.colGridColor = Me.ColorFromString(SchemeKey.GetValue("GridColor"))
+                SchemeRow.colHighlightColor = Me.ColorFromString(SchemeKey.GetValue("HighlightColor"))
+                SchemeRow.colIntersectPreviewColor = Me.ColorFromString(SchemeKey.GetValue("IntersectPreviewColor"))
+                SchemeRow.colMeasureColor = Me.ColorFromString(SchemeKey.GetValue("MeasureColor"))
+                SchemeRow.colOverConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("OverConstrainConstructionColor"))
+                SchemeRow.colOverConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("OverConstrainCurveColor"))
+                SchemeRow.colPrimarySelectColor = Me.ColorFromString(SchemeKey.GetValue("PrimarySelectColor"))
+                SchemeRow.colReferenceCurveColor = Me.ColorFromString(SchemeKey.GetValue("ReferenceCurveColor"))
+                SchemeRow.colReticleColor = Me.ColorFromString(SchemeKey.GetValue("ReticleColor"))
+                SchemeRow.colScreenColor = Me.ColorFromString(SchemeKey.GetValue("ScreenColor"))
+                SchemeRow.colSecondarySelectColor = Me.ColorFromString(SchemeKey.GetValue("SecondarySelectColor"))
+                SchemeRow.colSickColor = Me.ColorFromString(SchemeKey.GetValue("SickColor"))
+                SchemeRow.colSketchPreviewColor = Me.ColorFromString(SchemeKey.GetValue("SketchPreviewColor"))
+                SchemeRow.colTopScreenColor = Me.ColorFromString(SchemeKey.GetValue("TopScreenColor"))
+                SchemeRow.colTriadOriginColor = Me.ColorFromString(SchemeKey.GetValue("TriadOriginColor"))
+                SchemeRow.colTriadUnselectableColor = Me.ColorFromString(SchemeKey.GetValue("TriadUnselectableColor"))
+                SchemeRow.colTriadXColor = Me.ColorFromString(SchemeKey.GetValue("TriadXColor"))
+                SchemeRow.colTriadYColor = Me.ColorFromString(SchemeKey.GetValue("TriadYColor"))
+                SchemeRow.colTriadZColor = Me.ColorFromString(SchemeKey.GetValue("TriadZColor"))
+                SchemeRow.colUnderConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("UnderConstrainConstructionColor"))
+                SchemeRow.colUnderConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("UnderConstrainCurveColor"))
+                SchemeRow.colWorkFeatureColor = Me.ColorFromString(SchemeKey.GetValue("WorkFeatureColor"))
+                SchemeRow.colInclusiveSelectionColor = Me.ColorFromString(SchemeKey.GetValue("InclusiveSelectionColor"))
+                SchemeRow.colExclusiveSelectionColor = Me.ColorFromString(SchemeKey.GetValue("ExclusiveSelectionColor"))
+                SchemeRow.colWorkPlaneColor = Me.ColorFromString(SchemeKey.GetValue("WorkPlaneColor"))
+                SchemeRow.colWorkPlaneBackColor = Me.ColorFromString(SchemeKey.GetValue("WorkPlaneBackColor"))
+                SchemeRow.colSupplementalSelectColor = Me.ColorFromString(SchemeKey.GetValue("SupplementalSelectColor"))
+                SchemeRow.colAuxiliarySelectColor = Me.ColorFromString(SchemeKey.GetValue("AuxiliarySelectColor"))
                 'Sheet Metal specific settings color
-                m_Row.colBendGlyphColor = Me.ColorFromString(SchemeKey.GetValue("BendGlyphColor"))
-                m_Row.colBendGlyphBorderColor = Me.ColorFromString(SchemeKey.GetValue("BendGlyphBorderColor"))
-                m_Row.colBendOrderGlyphColor = Me.ColorFromString(SchemeKey.GetValue("BendOrderGlyphColor"))
-                m_Row.colBendOrderGlyphBorderColor = Me.ColorFromString(SchemeKey.GetValue("BendOrderGlyphBorderColor"))
-                m_Row.colCornerGlyphColor = Me.ColorFromString(SchemeKey.GetValue("CornerGlyphColor"))
-                m_Row.colCornerGlyphBorderColor = Me.ColorFromString(SchemeKey.GetValue("CornerGlyphBorderColor"))
-                m_Row.colGlyphEditColor = Me.ColorFromString(SchemeKey.GetValue("GlyphEditColor"))
-                m_Row.colGlyphEditBorderColor = Me.ColorFromString(SchemeKey.GetValue("GlyphEditBorderColor"))
-                m_Row.colGlyphBorderColor = Me.ColorFromString(SchemeKey.GetValue("GlyphBorderColor"))
-                m_Row.colTransientSurfaceColor = Me.ColorFromString(SchemeKey.GetValue("TransientSurfaceColor"))
-                m_Row.colFlatPatternWireColor = Me.ColorFromString(SchemeKey.GetValue("FlatPatternWireColor"))
-                m_Row.colPunchWireColor = Me.ColorFromString(SchemeKey.GetValue("PunchWireColor"))
-                m_Row.colRollWireColor = Me.ColorFromString(SchemeKey.GetValue("RollWireColor"))
+                SchemeRow.colBendGlyphColor = Me.ColorFromString(SchemeKey.GetValue("BendGlyphColor"))
+                SchemeRow.colBendGlyphBorderColor = Me.ColorFromString(SchemeKey.GetValue("BendGlyphBorderColor"))
+                SchemeRow.colBendOrderGlyphColor = Me.ColorFromString(SchemeKey.GetValue("BendOrderGlyphColor"))
+                SchemeRow.colBendOrderGlyphBorderColor = Me.ColorFromString(SchemeKey.GetValue("BendOrderGlyphBorderColor"))
+                SchemeRow.colCornerGlyphColor = Me.ColorFromString(SchemeKey.GetValue("CornerGlyphColor"))
+                SchemeRow.colCornerGlyphBorderColor = Me.ColorFromString(SchemeKey.GetValue("CornerGlyphBorderColor"))
+                SchemeRow.colGlyphEditColor = Me.ColorFromString(SchemeKey.GetValue("GlyphEditColor"))
+                SchemeRow.colGlyphEditBorderColor = Me.ColorFromString(SchemeKey.GetValue("GlyphEditBorderColor"))
+                SchemeRow.colGlyphBorderColor = Me.ColorFromString(SchemeKey.GetValue("GlyphBorderColor"))
+                SchemeRow.colTransientSurfaceColor = Me.ColorFromString(SchemeKey.GetValue("TransientSurfaceColor"))
+                SchemeRow.colFlatPatternWireColor = Me.ColorFromString(SchemeKey.GetValue("FlatPatternWireColor"))
+                SchemeRow.colPunchWireColor = Me.ColorFromString(SchemeKey.GetValue("PunchWireColor"))
+                SchemeRow.colRollWireColor = Me.ColorFromString(SchemeKey.GetValue("RollWireColor"))
                 'Version 10 additions
-                m_Row.colTertiarySelectColor = Me.ColorFromString(SchemeKey.GetValue("TertiarySelectColor"))
-                m_Row.colConstructionFaceColor = Me.ColorFromString(SchemeKey.GetValue("ConstructionFaceColor"))
-                m_Row.colConstructionEdgeColor = Me.ColorFromString(SchemeKey.GetValue("ConstructionEdgeColor"))
-                m_Row.colInteroperabilityMatchedColor = Me.ColorFromString(SchemeKey.GetValue("InteroperabilityMatchedColor"))
-                m_Row.colInteroperabilityUpdatedColor = Me.ColorFromString(SchemeKey.GetValue("InteroperabilityUpdatedColor"))
-                m_Row.colInteroperabilityDeletedColor = Me.ColorFromString(SchemeKey.GetValue("InteroperabilityDeletedColor"))
-                m_Row.colInteroperabilityOrphanedColor = Me.ColorFromString(SchemeKey.GetValue("InteroperabilityOrphanedColor"))
+                SchemeRow.colTertiarySelectColor = Me.ColorFromString(SchemeKey.GetValue("TertiarySelectColor"))
+                SchemeRow.colConstructionFaceColor = Me.ColorFromString(SchemeKey.GetValue("ConstructionFaceColor"))
+                SchemeRow.colConstructionEdgeColor = Me.ColorFromString(SchemeKey.GetValue("ConstructionEdgeColor"))
+                SchemeRow.colInteroperabilityMatchedColor = Me.ColorFromString(SchemeKey.GetValue("InteroperabilityMatchedColor"))
+                SchemeRow.colInteroperabilityUpdatedColor = Me.ColorFromString(SchemeKey.GetValue("InteroperabilityUpdatedColor"))
+                SchemeRow.colInteroperabilityDeletedColor = Me.ColorFromString(SchemeKey.GetValue("InteroperabilityDeletedColor"))
+                SchemeRow.colInteroperabilityOrphanedColor = Me.ColorFromString(SchemeKey.GetValue("InteroperabilityOrphanedColor"))
                 'added in version 10
                 SchemeKey.Close()
-                m_Row.EndEdit()
-                m_colorscheme.Rows.Add(m_Row)
+                SchemeRow.EndEdit()
+                ColorSchemeTable.Rows.Add(SchemeRow)
             Next
-            RegistryCurrentUser.Close()
+            SchemesKey.Close()
         End If
         ' Marks every loaded row unchanged, so later edits in the grid show up as modifications
         ' against the registry state. This also runs when no Schemes key exists, leaving an empty
         ' table.
-        m_colorscheme.AcceptChanges()
+        ColorSchemeTable.AcceptChanges()
     End Sub
 
     ''' <summary>
@@ -170,7 +170,6 @@ Partial Public Class FColorSchemeEditor
     ''' as they are.
     ''' </summary>
     Private Sub WriteColorSchemes(ByVal Product As String)
-        Dim m_colorscheme As XMLSchemaColor.ColorSchemeDataTable = dsSchemeColor.ColorScheme
         Dim RegistryNewKey As Microsoft.Win32.RegistryKey
         ' The trailing backslash lets the scheme name be appended directly as the last path
         ' segment.
@@ -337,7 +336,6 @@ Partial Public Class FColorSchemeEditor
     End Function
 
     Private Sub lstSchemeList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstSchemeList.SelectedIndexChanged
-        Dim m_colorscheme As XMLSchemaColor.ColorSchemeDataTable = dsSchemeColor.ColorScheme
         ' This assumes list index i shows table row i, so the editors bound to the table move to
         ' the chosen scheme's row. Any change to how the list is filled must keep one item per
         ' row, in row order.
