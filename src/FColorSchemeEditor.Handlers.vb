@@ -7,8 +7,8 @@ Partial Public Class FColorSchemeEditor
         Try
             If Me.rad3DDocument.Checked = True Then
                 'enable 3d doc
-                gridColorScheme.Rows(0).Visible = False
-                gridColorScheme.Rows(1).Visible = True
+                Me.Document2D.Visible = False
+                Me.Document3D.Visible = True
                 ' A position of -1 means there is no current scheme row, so there is no color to
                 ' preview.
                 If Me.BindingContext(Me.dsSchemeColor.ColorScheme).Position <> -1 Then
@@ -18,8 +18,8 @@ Partial Public Class FColorSchemeEditor
                 End If
             Else
                 'enable 2d doc
-                gridColorScheme.Rows(0).Visible = True
-                gridColorScheme.Rows(1).Visible = False
+                Me.Document2D.Visible = True
+                Me.Document3D.Visible = False
                 If Me.BindingContext(Me.dsSchemeColor.ColorScheme).Position <> -1 Then
                     Me.SetBackgroundColor(CType(Me.BindingContext(Me.dsSchemeColor.ColorScheme).Current.row, XMLSchemaColor.ColorSchemeRow).col2DScreenColor)
                 End If
@@ -40,10 +40,10 @@ Partial Public Class FColorSchemeEditor
     Private Sub gridColorScheme_CellValueChanging(ByVal sender As Object, ByVal e As DevExpress.XtraVerticalGrid.Events.CellValueChangedEventArgs) Handles gridColorScheme.CellValueChanging
         ' This runs while a value is still being edited, so the background follows the edit before
         ' it is committed.
-        If (e).Row.Properties.FieldName = "colScreenColor" Then
+        If e.Row.Properties.FieldName = "colScreenColor" Then
             SetBackgroundColor(e.Value)
         End If
-        If (e).Row.Properties.FieldName = "col2DScreenColor" Then
+        If e.Row.Properties.FieldName = "col2DScreenColor" Then
             SetBackgroundColor(e.Value)
         End If
     End Sub
@@ -95,8 +95,7 @@ Partial Public Class FColorSchemeEditor
         If Me.BindingContext(Me.dsSchemeColor.ColorScheme).Position <> -1 Then
             ' Keeps the swatch's red, green and blue and swaps in the slider value as the alpha
             ' byte.
-            Dim t As System.Drawing.Color = System.Drawing.Color.FromArgb(Me.trkAlpha.Value, Me.pbColor.BackColor.R, Me.pbColor.BackColor.G, Me.pbColor.BackColor.B)
-            Me.pbColor.BackColor = t
+            Me.pbColor.BackColor = System.Drawing.Color.FromArgb(Me.trkAlpha.Value, Me.pbColor.BackColor.R, Me.pbColor.BackColor.G, Me.pbColor.BackColor.B)
         End If
     End Sub
 

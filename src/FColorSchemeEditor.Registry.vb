@@ -89,8 +89,6 @@ Partial Public Class FColorSchemeEditor
                 SchemeRow.colBBoxShadedColor = Me.ColorFromString(SchemeKey.GetValue("BBoxShadedColor"))
                 SchemeRow.colBottomScreenColor = Me.ColorFromString(SchemeKey.GetValue("BottomScreenColor"))
                 SchemeRow.colConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainConstructionColor"))
-                SchemeRow.colConstrainConstructionColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainConstructionColor"))
-                SchemeRow.colConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainCurveColor"))
                 SchemeRow.colConstrainCurveColor = Me.ColorFromString(SchemeKey.GetValue("ConstrainCurveColor"))
                 SchemeRow.colCutPreviewColor = Me.ColorFromString(SchemeKey.GetValue("CutPreviewColor"))
                 SchemeRow.colDimensionColor = Me.ColorFromString(SchemeKey.GetValue("DimensionColor"))
@@ -307,7 +305,7 @@ Partial Public Class FColorSchemeEditor
         ' GetValue returns Nothing when the scheme has no such value. It is then loaded as ARGB 0,
         ' with all channels zero, including alpha.
         If ColorString Is Nothing Then
-            Return (System.Drawing.Color.FromArgb(0, 0, 0, 0).ToArgb)
+            Return System.Drawing.Color.FromArgb(0, 0, 0, 0).ToArgb
         End If
         Dim colorarray As String() = ColorString.Split(","c)
 
@@ -321,8 +319,7 @@ Partial Public Class FColorSchemeEditor
         Dim Green As Integer = Math.Abs(CInt(Val(colorarray(1)) * 255))
         Dim Blue As Integer = Math.Abs(CInt(Val(colorarray(2)) * 255))
         Dim Alpha As Integer = Math.Abs(CInt(Val(colorarray(3)) * 255))
-        Dim TempColor As System.Drawing.Color = System.Drawing.Color.FromArgb(Alpha, Red, Green, Blue)
-        Return (TempColor.ToArgb)
+        Return System.Drawing.Color.FromArgb(Alpha, Red, Green, Blue).ToArgb
     End Function
 
     Private Function StringFromColor(ByVal ColorInteger As Integer) As String
