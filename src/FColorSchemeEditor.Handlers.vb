@@ -175,13 +175,13 @@ Partial Public Class FColorSchemeEditor
             Me.lstSchemeList.Items.Remove(Me.lstSchemeList.SelectedItem)
 
             'delete registry entry
-            Dim RegColorSchemeKEY As Microsoft.Win32.RegistryKey
+            Dim SchemesKey As Microsoft.Win32.RegistryKey
             ' Any failure here, such as a missing key, is ignored, and by then the row and the
             ' list entry are already gone.
             Try
-                RegColorSchemeKEY = Registry.CurrentUser.OpenSubKey(strSchemeBasePath, True)
-                RegColorSchemeKEY.DeleteSubKeyTree(strRegSubKey)
-                RegColorSchemeKEY.Close()
+                SchemesKey = Registry.CurrentUser.OpenSubKey(strSchemeBasePath, True)
+                SchemesKey.DeleteSubKeyTree(strRegSubKey)
+                SchemesKey.Close()
             Catch ex As Exception
 
             End Try
@@ -200,12 +200,12 @@ Partial Public Class FColorSchemeEditor
     End Sub
 
     Private Sub mnuExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExport.Click
-        Dim strSearchForRegKey As String = "HKEY_CURRENT_USER\Software\Autodesk\Inventor\" & Me.cbProductList.GetItemText(Me.cbProductList.SelectedItem) & "\System\Preferences\ColorSchemes\Schemes"
+        Dim strSchemesKey As String = "HKEY_CURRENT_USER\Software\Autodesk\Inventor\" & Me.cbProductList.GetItemText(Me.cbProductList.SelectedItem) & "\System\Preferences\ColorSchemes\Schemes"
         Me.SaveFileDialog.Filter = "Registry Files |*.reg"
         If Me.SaveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The quotes keep file and key paths with spaces as single arguments; regedit /e
             ' writes the key and all its subkeys.
-            Dim s As String = "/e """ & Me.SaveFileDialog.FileName & """ """ & strSearchForRegKey & """"
+            Dim s As String = "/e """ & Me.SaveFileDialog.FileName & """ """ & strSchemesKey & """"
             System.Diagnostics.Process.Start("regedit", s)
         End If
     End Sub
